@@ -689,6 +689,7 @@ Partial Public Class ImaginationToolForm
         Me.Label14.Text = "FixNR"
         Me.ClientSize = New System.Drawing.Size(240, 268)
         Me.Controls.Add(Me.TabForm)
+        Me.KeyPreview = True
         Me.Menu = Me.MainMenu1
         Me.Text = "RenreRio"
 

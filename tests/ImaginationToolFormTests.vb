@@ -122,6 +122,22 @@ Public Class ImaginationToolFormTests
     End Sub
 
     <Fact>
+    Public Sub ArrowKeysStepTheAddressAndEnterConvertsIt()
+        form.TXT_Dip.Text = "20"
+        Press(form.TXT_Dip, Keys.Enter, Keys.Up, Keys.Up)
+        Assert.Equal("22", form.TXT_Dip.Text)
+        Press(form.TXT_Dip, Keys.Right)
+        Assert.Equal("32", form.TXT_Dip.Text)
+        Press(form.TXT_Dip, Keys.Down)
+        Assert.Equal("31", form.TXT_Dip.Text)
+        Press(form.TXT_Dip, Keys.Left, Keys.Left)
+        Assert.Equal("11", form.TXT_Dip.Text)
+        form.TXT_Dip.Text = "77"
+        Press(form.TXT_Dip, Keys.Enter)
+        Assert.Equal("64 8 4 1", SwitchesOn())
+    End Sub
+
+    <Fact>
     Public Sub Power_RecomputesOnKeyReleaseAndLetsOnlyDigitsBeTyped()
         form.TXT_v1.Text = "230"
         form.TXT_a1.Text = "2"
