@@ -194,6 +194,8 @@ Partial Public Class ImaginationToolForm
         If b2 = True Then number = number + 4
         If b1 = True Then number = number + 2
         If b0 = True Then number = number + 1
+        ' NR guards the arrow keys, so it follows the address the switches now show.
+        NR = number
         TXT_Dip.Text = CType(number, String)
     End Sub
     ''' <summary>

@@ -138,6 +138,14 @@ Public Class ImaginationToolFormTests
     End Sub
 
     <Fact>
+    Public Sub ArrowKeysStepFromTheSumOfClickedSwitches()
+        Click(form.BTN_on8)
+        Press(form.TXT_Dip, Keys.Down)
+        Assert.Equal("255", form.TXT_Dip.Text)
+        Assert.Equal("128 64 32 16 8 4 2 1", SwitchesOn())
+    End Sub
+
+    <Fact>
     Public Sub Power_RecomputesOnKeyReleaseAndLetsOnlyDigitsBeTyped()
         form.TXT_v1.Text = "230"
         form.TXT_a1.Text = "2"
