@@ -305,7 +305,7 @@ Partial Public Class ImaginationToolForm
             TXT_evenLoad44.Text = CStr(0.133 * CDbl(TXT_evenload.Text))
             TXT_EvenLoad15.Text = CStr(0.098 * CDbl(TXT_evenload.Text))
             TXT_EvenLoad25.Text = CStr(0.286 * CDbl(TXT_evenload.Text))
-            TXT_EvenLoad35.Text = CStr(0.195 * CDbl(TXT_evenload.Text))
+            TXT_EvenLoad35.Text = CStr(0.232 * CDbl(TXT_evenload.Text))
             TXT_EvenLoad45.Text = CStr(0.286 * CDbl(TXT_evenload.Text))
             TXT_EvenLoad55.Text = CStr(0.098 * CDbl(TXT_evenload.Text))
             TXT_EvenLoad16.Text = CStr(0.079 * CDbl(TXT_evenload.Text))

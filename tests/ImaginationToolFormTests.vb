@@ -170,6 +170,13 @@ Public Class ImaginationToolFormTests
     End Sub
 
     <Fact>
+    Public Sub EvenLoad_FivePointRowCarriesTheWholeLoad()
+        form.TXT_evenload.Text = "1000"
+        Click(form.BTN_calc_evenload)
+        Assert.Equal(1000.0, {form.TXT_EvenLoad15, form.TXT_EvenLoad25, form.TXT_EvenLoad35, form.TXT_EvenLoad45, form.TXT_EvenLoad55}.Sum(Function(b) CDbl(b.Text)), 6)
+    End Sub
+
+    <Fact>
     Public Sub Rigging_CalculatesBothWeightsTheAngleBetweenAndDrawsTheLegs()
         form.TXT_w.Text = "1000"
         form.TXT_angle1.Text = "30"
