@@ -163,16 +163,10 @@ Public Class ImaginationToolFormTests
     End Sub
 
     <Fact>
-    Public Sub EvenLoad_SpreadsTheLoadOverThePoints()
+    Public Sub EvenLoad_SpreadsTheWholeLoadOverThePoints()
         form.TXT_evenload.Text = "1000"
         Click(form.BTN_calc_evenload)
         Assert.Equal({"188", "625", "188"}, {form.TXT_evenLoad13.Text, form.TXT_evenLoad23.Text, form.TXT_evenLoad33.Text})
-    End Sub
-
-    <Fact>
-    Public Sub EvenLoad_FivePointRowCarriesTheWholeLoad()
-        form.TXT_evenload.Text = "1000"
-        Click(form.BTN_calc_evenload)
         Assert.Equal(1000.0, {form.TXT_EvenLoad15, form.TXT_EvenLoad25, form.TXT_EvenLoad35, form.TXT_EvenLoad45, form.TXT_EvenLoad55}.Sum(Function(b) CDbl(b.Text)), 6)
     End Sub
 
