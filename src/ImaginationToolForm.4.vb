@@ -199,35 +199,40 @@ Partial Public Class ImaginationToolForm
         TXT_Dip.Text = CType(number, String)
     End Sub
     ''' <summary>
-    ''' Each arrow step is computed from TXT_Dip but guarded by NR. colors writes the text back so
-    ''' the two agree. The guards keep results in 0 to 511: Up stops at 511, Right stops at 510 from
-    ''' 500, and Left stops at 0 from 10.
+    ''' NR is first read from TXT_Dip, so each arrow steps the address the box shows, and a box that
+    ''' holds no address in 0 to 511 takes no step. The guards keep results in 0 to 511: Up stops at
+    ''' 511, Right stops at 510 from 500, and Left stops at 0 from 10.
     ''' </summary>
     Private Sub DipSwitchForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If IsNumeric(TXT_Dip.Text) AndAlso CType(TXT_Dip.Text, Integer) >= 0 AndAlso CType(TXT_Dip.Text, Integer) < 512 Then
+            NR = CType(TXT_Dip.Text, Integer)
+        ElseIf e.KeyCode <> 13 Then
+            Exit Sub
+        End If
         If e.KeyCode = Keys.Up Then
             If NR < 511 Then
-                NR = CType(TXT_Dip.Text, Double) + 1
+                NR = NR + 1
                 TXT_Dip.Text = CType(NR, String)
                 Call colors(NR)
             End If
         End If
         If e.KeyCode = Keys.Down Then
             If NR > 0 Then
-                NR = CType(TXT_Dip.Text, Double) - 1
+                NR = NR - 1
                 TXT_Dip.Text = CType(NR, String)
                 Call colors(NR)
             End If
         End If
         If e.KeyCode = Keys.Left Then
             If NR > 9 Then
-                NR = CType(TXT_Dip.Text, Double) - 10
+                NR = NR - 10
                 TXT_Dip.Text = CType(NR, String)
                 Call colors(NR)
             End If
         End If
         If e.KeyCode = Keys.Right Then
             If NR < 501 Then
-                NR = CType(TXT_Dip.Text, Double) + 10
+                NR = NR + 10
                 TXT_Dip.Text = CType(NR, String)
                 Call colors(NR)
             End If

@@ -135,6 +135,11 @@ Public Class ImaginationToolFormTests
         form.TXT_Dip.Text = "77"
         Press(form.TXT_Dip, Keys.Enter)
         Assert.Equal("64 8 4 1", SwitchesOn())
+        For Each bad In {"600", ""}
+            form.TXT_Dip.Text = bad
+            Press(form.TXT_Dip, Keys.Up, Keys.Down)
+        Next
+        Assert.Equal("64 8 4 1", SwitchesOn())
     End Sub
 
     <Fact>
