@@ -126,7 +126,7 @@ Partial Public Class ImaginationToolForm
     End Sub
 
     Private Sub BTN_Offset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Offset.Click
-        If IsNumeric(TXT_Offset.Text) Then
+        If IsNumeric(TXT_Offset.Text) And IsNumeric(TXT_FixNr.Text) And IsNumeric(TXT_Dip.Text) Then
             ' The counter goes up before the range check, so clicks whose offset is then rejected
             ' are counted as well. It is floored at 0.
             TXT_FixNr.Text = CType(CType(TXT_FixNr.Text, Double) + 1, String)

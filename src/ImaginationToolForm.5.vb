@@ -345,7 +345,7 @@ Partial Public Class ImaginationToolForm
 
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_offsetMinus.Click
-        If IsNumeric(TXT_Offset.Text) = True And IsNumeric(TXT_FixNr.Text) = True Then
+        If IsNumeric(TXT_Offset.Text) = True And IsNumeric(TXT_FixNr.Text) = True And IsNumeric(TXT_Dip.Text) = True Then
             ' FixNr is lowered and clamped at 0 before the address check, so it stays lowered even
             ' when the check below fails.
             TXT_FixNr.Text = CStr(CDbl(TXT_FixNr.Text) - 1)

@@ -104,7 +104,12 @@ Public Class ImaginationToolFormTests
         Assert.Equal("8 4 2 1", SwitchesOn())
         form.TXT_Dip.Text = "510"
         Click(form.BTN_Offset)
-        Assert.Equal(1, messageBoxes)
+        form.TXT_Dip.Text = ""
+        Click(form.BTN_Offset)
+        form.TXT_Dip.Text = "1"
+        form.TXT_FixNr.Text = ""
+        Click(form.BTN_Offset)
+        Assert.Equal(3, messageBoxes)
         Assert.Equal("8 4 2 1", SwitchesOn())
     End Sub
 
@@ -117,7 +122,9 @@ Public Class ImaginationToolFormTests
         Assert.Equal("0", form.TXT_FixNr.Text)
         form.TXT_Dip.Text = "5"
         Click(form.BTN_offsetMinus)
-        Assert.Equal(1, messageBoxes)
+        form.TXT_Dip.Text = ""
+        Click(form.BTN_offsetMinus)
+        Assert.Equal(2, messageBoxes)
         Assert.Equal("64 16 8", SwitchesOn())
     End Sub
 
