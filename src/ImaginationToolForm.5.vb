@@ -354,10 +354,10 @@ Partial Public Class ImaginationToolForm
 
             NR = CInt(TXT_Dip.Text)
             NR_offset = CInt(TXT_Offset.Text)
-            ' The address must lie in 0–512 and must stay at or above 0 after subtracting the
+            ' The address must lie in 0–512 and must stay in 0–511 after subtracting the
             ' offset. For example, 100 with offset 12 gives 88, while 5 with offset 12 is
             ' rejected.
-            If NR >= 0 And NR <= 512 And NR - NR_offset >= 0 Then
+            If NR >= 0 And NR <= 512 And NR - NR_offset >= 0 And NR - NR_offset < 512 Then
                 NR = NR - NR_offset
                 colors(NR)
             Else

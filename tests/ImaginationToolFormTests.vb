@@ -124,7 +124,10 @@ Public Class ImaginationToolFormTests
         Click(form.BTN_offsetMinus)
         form.TXT_Dip.Text = ""
         Click(form.BTN_offsetMinus)
-        Assert.Equal(2, messageBoxes)
+        form.TXT_Dip.Text = "512"
+        form.TXT_Offset.Text = "0"
+        Click(form.BTN_offsetMinus)
+        Assert.Equal(3, messageBoxes)
         Assert.Equal("64 16 8", SwitchesOn())
     End Sub
 
