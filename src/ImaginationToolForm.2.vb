@@ -18,6 +18,10 @@ Partial Public Class ImaginationToolForm
     End Sub
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            myPen.Dispose()
+            myPen2.Dispose()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 
