@@ -252,7 +252,7 @@ Partial Public Class ImaginationToolForm
         End If
     End Sub
 
-    Private Sub TXT_v1__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXT_v1.KeyPress
+    Private Sub TXT_v1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXT_v1.KeyPress
         ' Only digits, Backspace and Enter get through, so a decimal point or minus sign cannot be
         ' typed.
         If (e.KeyChar < "0" Or e.KeyChar > "9") And Not e.KeyChar = vbBack And Not _

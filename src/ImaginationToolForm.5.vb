@@ -176,11 +176,7 @@ Partial Public Class ImaginationToolForm
         Call DIP()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name this handles BTN_calculateWeight. Button1_Click further down belongs to a
-    ''' different button.
-    ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_calculateWeight.Click
+    Private Sub BTN_calculateWeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_calculateWeight.Click
         Call CalculateAngle()
     End Sub
 
@@ -344,7 +340,7 @@ Partial Public Class ImaginationToolForm
         End If
 
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_offsetMinus.Click
+    Private Sub BTN_offsetMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_offsetMinus.Click
         If IsNumeric(TXT_Offset.Text) = True And IsNumeric(TXT_FixNr.Text) = True And IsNumeric(TXT_Dip.Text) = True Then
             ' FixNr is lowered and clamped at 0 before the address check, so it stays lowered even
             ' when the check below fails.
