@@ -130,7 +130,7 @@ Partial Public Class ImaginationToolForm
             ' The counter goes up before the range check, so clicks whose offset is then rejected
             ' are counted as well. It is floored at 0.
             TXT_FixNr.Text = CType(CType(TXT_FixNr.Text, Double) + 1, String)
-            If CType(TXT_FixNr.Text, Double) < 0 Then TXT_FixNr.Text = CType(0, String)
+            If CType(TXT_FixNr.Text, Double) < 0 Then TXT_FixNr.Text = "0"
             NR = CType(TXT_Dip.Text, Integer)
             NR_offset = CType(TXT_Offset.Text, Integer)
             ' Only the sum is range-checked, so a negative offset works. 10 with offset -5 gives
@@ -206,7 +206,7 @@ Partial Public Class ImaginationToolForm
     Private Sub DipSwitchForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If IsNumeric(TXT_Dip.Text) AndAlso CType(TXT_Dip.Text, Integer) >= 0 AndAlso CType(TXT_Dip.Text, Integer) < 512 Then
             NR = CType(TXT_Dip.Text, Integer)
-        ElseIf e.KeyCode <> 13 Then
+        ElseIf e.KeyCode <> Keys.Enter Then
             Exit Sub
         End If
         If e.KeyCode = Keys.Up Then
@@ -237,8 +237,8 @@ Partial Public Class ImaginationToolForm
                 Call colors(NR)
             End If
         End If
-        ' Key code 13 is Enter. It validates the typed address the same way as BTN_Dip_Click.
-        If e.KeyCode = 13 Then
+        ' Enter validates the typed address the same way as BTN_Dip_Click.
+        If e.KeyCode = Keys.Enter Then
             If IsNumeric(TXT_Dip.Text) Then
                 NR = CType(TXT_Dip.Text, Integer)
                 If NR >= 0 And NR < 512 Then

@@ -228,7 +228,7 @@ Partial Public Class ImaginationToolForm
 
             ' The legs are measured from the horizontal on opposite sides, so the angle between
             ' them is 180 − a1 − a2, rounded by CInt. For example, 30 and 45 give 105.
-            Angle = CInt(180 - CDbl(TXT_angle1.Text) * 1 - CDbl(TXT_angle2.Text) * 1)
+            Angle = CInt(180 - CDbl(TXT_angle1.Text) - CDbl(TXT_angle2.Text))
             Label12.Text = CStr(Angle)
             Label13.Text = CStr(Angle)
             g2D.Dispose()
@@ -345,7 +345,7 @@ Partial Public Class ImaginationToolForm
             ' FixNr is lowered and clamped at 0 before the address check, so it stays lowered even
             ' when the check below fails.
             TXT_FixNr.Text = CStr(CDbl(TXT_FixNr.Text) - 1)
-            If CDbl(TXT_FixNr.Text) < 0 Then TXT_FixNr.Text = CStr(0)
+            If CDbl(TXT_FixNr.Text) < 0 Then TXT_FixNr.Text = "0"
 
 
             NR = CInt(TXT_Dip.Text)
