@@ -49,10 +49,6 @@ Partial Public Class ImaginationToolForm
 	Friend WithEvents LBL_Even4 As System.Windows.Forms.Label
 	Friend WithEvents LBL_EVEN5 As System.Windows.Forms.Label
 	Friend WithEvents LBL_Even6 As System.Windows.Forms.Label
-	''' <summary>
-	''' The digits in these names are kept exactly as declared. The set is not a complete grid, so
-	''' code that builds these names by pattern must check that each one exists.
-	''' </summary>
 	Friend WithEvents TXT_EvenLoad15 As System.Windows.Forms.TextBox
 	Friend WithEvents TXT_EvenLoad55 As System.Windows.Forms.TextBox
 	Friend WithEvents TXT_EvenLoad67 As System.Windows.Forms.TextBox
